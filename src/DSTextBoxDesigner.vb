@@ -25,4 +25,14 @@ Public Class DSTextBoxDesigner
 
     End Sub
 
+    ''' <summary>
+    ''' 从设计器的属性窗口中隐藏 FilterAttributes 列出的属性
+    ''' </summary>
+    Protected Overrides Sub PreFilterProperties(ByVal properties As System.Collections.IDictionary)
+        MyBase.PreFilterProperties(properties)
+        For Each 属性名 As String In FilterAttributes
+            properties.Remove(属性名)
+        Next
+    End Sub
+
 End Class
