@@ -65,7 +65,9 @@ Public Class 图形图像
                 Case 16 '与2毫无区别
                     bmp.RotateFlip(System.Drawing.RotateFlipType.Rotate180FlipX)
             End Select
+            Dim 原图 As Image = czkj.Image
             czkj.Image = bmp
+            原图.Dispose()
         Catch ex As Exception
 
         End Try
