@@ -23,7 +23,7 @@ Module 公共模块
         Dim cc As Long
         Dim starttime As DateTime = DateTime.Now
         ' A tick is 100 ns, so 10000 per millisecond: 500 gives 5,000,000 ticks.
-        cc = CLng(Interval) * 10000
+        cc = Interval * TimeSpan.TicksPerMillisecond
         Do While (DateTime.Now.Ticks - starttime.Ticks) < (cc)
             '使用这个延时很重要，等待期间继续处理界面消息，防止程序失去响应
             Application.DoEvents()
